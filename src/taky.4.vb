@@ -333,6 +333,8 @@ Partial Public Class taky
         ' A saved X of 0 is treated as no saved position, so the designer location is kept.
         If pt.X = 0 Then
         Else
+            ' Manual, so that the saved position is not centred again after Load (as Mono does).
+            StartPosition = FormStartPosition.Manual
             Location = My.Settings.Item("uxy")
         End If
 
@@ -387,7 +389,7 @@ Partial Public Class taky
         ' Create a httpClient object
         Dim client As HttpClient = New HttpClient()
         ' The query string carries the running version.
-        Dim request = New HttpRequestMessage(HttpMethod.[Get], "https://www.keypad-vendor.example/zalvevo_dn/version.txt?c=" & My.Application.Info.Version.ToString)
+        Dim request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.versionurl & "?c=" & My.Application.Info.Version.ToString)
         ' This blocks until the reply arrives, so closing waits on the network.
         Dim response = client.SendAsync(request).GetAwaiter().GetResult()
 

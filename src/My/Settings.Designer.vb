@@ -91,6 +91,15 @@ Namespace My
                 Me("version") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("https://www.keypad-vendor.example/zalvevo_dn/version.txt")>  _
+        Public ReadOnly Property versionurl() As String
+            Get
+                Return CType(Me("versionurl"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
