@@ -107,8 +107,9 @@ Partial Public Class taky
         str = uu1.Tag
         um = str.Split(",")
 
-        ' Blanking the first part means the mark is appended only once. A second MeyToggle before
-        ' MeyToggleAlt would append nothing and save the marked caption as the plain one.
+        ' Blanking the first part means the mark is appended only once: while it is blank the mode
+        ' is already on, and a second MeyToggle before MeyToggleAlt changes nothing.
+        If um.GetValue(0) = "" Then Exit Sub
         uu1.Tag = "," + um.GetValue(1)
 
         ' Each key's plain caption is parked in its Tag so MeyToggleAlt can put it back. Texts and

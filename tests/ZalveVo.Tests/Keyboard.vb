@@ -10,6 +10,15 @@ Friend Module Keyboard
         End Get
     End Property
 
+    ''' <summary>Settings as on a first start: every user setting saved at its default.</summary>
+    Friend Sub FirstStart()
+        Settings.uxy = Point.Empty
+        Settings.ulayout = 1
+        Settings.ufontsize = 14
+        Settings.version = ""
+        Settings.Save()
+    End Sub
+
     Friend Function Shown() As ZalveVo.taky
         Dim f As New ZalveVo.taky()
         f.Show()
@@ -18,7 +27,10 @@ Friend Module Keyboard
 
     ''' <summary>An item of the status strip's menus, found by its name.</summary>
     Friend Function MenuItem(f As ZalveVo.taky, name As String) As ToolStripMenuItem
-        Return CType(CType(f.Controls("statusStrip1"), StatusStrip).Items.Find(name, True)(0), ToolStripMenuItem)
+        For Each menu As ToolStripDropDownItem In CType(f.Controls("statusStrip1"), StatusStrip).Items.OfType(Of ToolStripDropDownItem)()
+            If menu.DropDownItems.ContainsKey(name) Then Return CType(menu.DropDownItems(name), ToolStripMenuItem)
+        Next
+        Return Nothing
     End Function
 
     Friend Function Captions(ParamArray keys As Button()) As String

@@ -28,7 +28,7 @@ Public Class UpdateCheckTests
     End Class
 
     Public Sub New()
-        Settings.Reset()
+        FirstStart()
     End Sub
 
     Private Shared Function ClosedAt(where As Point, server As OneReply) As ZalveVo.My.MySettings
