@@ -31,13 +31,12 @@ Public Class UpdateCheckTests
         FirstStart()
     End Sub
 
-    Private Shared Function ClosedAt(where As Point, server As OneReply) As ZalveVo.My.MySettings
+    Private Shared Sub ClosedAt(where As Point, server As OneReply)
         Settings("versionurl") = server.Url
         Dim f = Shown()
         f.Location = where
         f.Close()
-        Return Settings
-    End Function
+    End Sub
 
     <Fact>
     Public Sub ClosingStoresThePositionAndTheServedVersion()
