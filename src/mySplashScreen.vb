@@ -4,14 +4,14 @@
 Public NotInheritable Class mySplashScreen
 
     ''' <summary>
-    ''' The path resolves against the working directory, and a missing file makes FromFile throw.
+    ''' The path resolves against the program's folder, so a start from any working directory finds it.
     ''' </summary>
     Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Splash screen background image must be set at runtime. Otherwise, Visual Studio
         ' will try to load it while we're trying to edit it, which in some cases results in a 
         ' crash of Visual Studio. This makes it difficult to edit the form.
-        Me.BackgroundImage = Image.FromFile("Resources/vvv.png")
+        Me.BackgroundImage = Image.FromFile(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources/vvv.png"))
 
         ' we use "zoom" sizing here
         Me.BackgroundImageLayout = ImageLayout.Zoom

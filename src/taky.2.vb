@@ -648,7 +648,7 @@ Partial Public Class taky
         btnS28.Location = New Point(x1, y1)
         x1 = x1 + btnS28.Width + 2
         btnS29.Location = New Point(x1, y1)
-        x1 = x1 + btnS28.Width + 2
+        x1 = x1 + btnS29.Width + 2
         btnS30.Location = New Point(x1, y1)
         x1 = x1 + btnS30.Width + 2
         btnS31.Location = New Point(x1, y1)

@@ -311,9 +311,9 @@ Partial Public Class taky
     End Sub
     Private Sub taky_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        ' The relative path is resolved against the current working directory, not the
-        ' executable's folder.
-        Icon = New System.Drawing.Icon("Resources/zalvevo.ico")
+        ' The relative path is resolved against the executable's folder, not the current working
+        ' directory.
+        Icon = New System.Drawing.Icon(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resources/zalvevo.ico"))
 
         umState = False
         If umState = True Then
@@ -391,13 +391,25 @@ Partial Public Class taky
         ' The query string carries the running version.
         Dim request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.versionurl & "?c=" & My.Application.Info.Version.ToString)
         ' This blocks until the reply arrives, so closing waits on the network.
-        Dim response = client.SendAsync(request).GetAwaiter().GetResult()
+        Dim response As HttpResponseMessage
+        Try
+            response = client.SendAsync(request).GetAwaiter().GetResult()
+        Catch ex As HttpRequestException
+            ' Offline or the host is unreachable: nothing is stored and the window still closes.
+            Exit Sub
+        Catch ex As Threading.Tasks.TaskCanceledException
+            ' The request timed out: the same.
+            Exit Sub
+        End Try
 
-        ' Only a 200 reply is stored. The body is saved verbatim and parsed as a version at the
-        ' next startup.
+        ' Only a 200 reply whose body parses as a version is stored. The body is saved verbatim and
+        ' parsed as a version at the next startup.
         If (response.StatusCode = Net.HttpStatusCode.OK) Then
-            My.Settings.Item("version") = response.Content.ReadAsStringAsync().Result.ToString
-            My.Settings.Save()
+            Dim body As String = response.Content.ReadAsStringAsync().Result.ToString
+            If Version.TryParse(body, Nothing) Then
+                My.Settings.Item("version") = body
+                My.Settings.Save()
+            End If
         End If
     End Sub
 

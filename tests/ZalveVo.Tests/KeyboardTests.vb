@@ -23,6 +23,21 @@ Public Class KeyboardTests
     End Sub
 
     <Fact>
+    Public Sub StartFromAnotherFolderFindsTheSplashImageAndTheIcon()
+        Dim here = Environment.CurrentDirectory
+        Environment.CurrentDirectory = IO.Path.GetTempPath()
+        Try
+            Using splash As New ZalveVo.mySplashScreen(), f = Shown()
+                splash.Show()
+                Assert.NotNull(splash.BackgroundImage)
+                Assert.True(f.Visible)
+            End Using
+        Finally
+            Environment.CurrentDirectory = here
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ConsonantKeyCaptionsTheVowelKeysWithItsSigns()
         Using f = Shown()
             f.mm1.PerformClick()

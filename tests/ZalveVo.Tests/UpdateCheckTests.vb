@@ -47,9 +47,24 @@ Public Class UpdateCheckTests
         Assert.Equal("9.1.0.0", Settings.version)
     End Sub
 
+    <Theory>
+    <InlineData("404 Not Found", "9.1.0.0")>
+    <InlineData("200 OK", "<html>busy</html>")>
+    Public Sub ClosingStoresNoVersionFromAnotherReply(status As String, body As String)
+        ClosedAt(New Point(120, 80), New OneReply(status, body))
+        Assert.Equal("", Settings.version)
+    End Sub
+
     <Fact>
-    Public Sub ClosingStoresNoVersionFromAnotherReply()
-        ClosedAt(New Point(120, 80), New OneReply("404 Not Found", "9.1.0.0"))
+    Public Sub ClosingWithTheServerUnreachableStillStoresThePosition()
+        Dim gone As New TcpListener(IPAddress.Loopback, 0)
+        gone.Start()
+        Settings("versionurl") = "http://127.0.0.1:" & CType(gone.LocalEndpoint, IPEndPoint).Port & "/zalvevo_dn/version.txt"
+        gone.Stop()
+        Dim f = Shown()
+        f.Location = New Point(120, 80)
+        f.Close()
+        Assert.Equal(New Point(120, 80), Settings.uxy)
         Assert.Equal("", Settings.version)
     End Sub
 
