@@ -31,8 +31,8 @@ Public Class UpdateCheckTests
         FirstStart()
     End Sub
 
-    Private Shared Sub ClosedAt(where As Point, server As OneReply)
-        Settings("versionurl") = server.Url
+    Private Shared Sub ClosedAt(where As Point, url As String)
+        Settings("versionurl") = url
         Dim f = Shown()
         f.Location = where
         f.Close()
@@ -41,7 +41,7 @@ Public Class UpdateCheckTests
     <Fact>
     Public Sub ClosingStoresThePositionAndTheServedVersion()
         Dim server As New OneReply("200 OK", "9.1.0.0")
-        ClosedAt(New Point(120, 80), server)
+        ClosedAt(New Point(120, 80), server.Url)
         Assert.Equal("GET /zalvevo_dn/version.txt?c=1.0.0.0 HTTP/1.1", server.RequestLine)
         Assert.Equal(New Point(120, 80), Settings.uxy)
         Assert.Equal("9.1.0.0", Settings.version)
@@ -51,7 +51,7 @@ Public Class UpdateCheckTests
     <InlineData("404 Not Found", "9.1.0.0")>
     <InlineData("200 OK", "<html>busy</html>")>
     Public Sub ClosingStoresNoVersionFromAnotherReply(status As String, body As String)
-        ClosedAt(New Point(120, 80), New OneReply(status, body))
+        ClosedAt(New Point(120, 80), New OneReply(status, body).Url)
         Assert.Equal("", Settings.version)
     End Sub
 
@@ -59,11 +59,9 @@ Public Class UpdateCheckTests
     Public Sub ClosingWithTheServerUnreachableStillStoresThePosition()
         Dim gone As New TcpListener(IPAddress.Loopback, 0)
         gone.Start()
-        Settings("versionurl") = "http://127.0.0.1:" & CType(gone.LocalEndpoint, IPEndPoint).Port & "/zalvevo_dn/version.txt"
+        Dim url = "http://127.0.0.1:" & CType(gone.LocalEndpoint, IPEndPoint).Port & "/zalvevo_dn/version.txt"
         gone.Stop()
-        Dim f = Shown()
-        f.Location = New Point(120, 80)
-        f.Close()
+        ClosedAt(New Point(120, 80), url)
         Assert.Equal(New Point(120, 80), Settings.uxy)
         Assert.Equal("", Settings.version)
     End Sub
