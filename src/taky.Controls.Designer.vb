@@ -50,5 +50,53 @@ Partial Class taky
     Friend WithEvents uu7 As System.Windows.Forms.Button
     Friend WithEvents uu8 As System.Windows.Forms.Button
     Friend WithEvents uu9 As System.Windows.Forms.Button
-
+    Friend WithEvents uu10 As Button
+    Friend WithEvents uu11 As Button
+    Friend WithEvents uu12 As Button
+    Friend WithEvents btnSymbols As Button
+    Friend WithEvents grpBox1 As GroupBox
+    Friend WithEvents btnS26 As Button
+    Friend WithEvents btnS27 As Button
+    Friend WithEvents btnS28 As Button
+    Friend WithEvents btnS29 As Button
+    Friend WithEvents btnS30 As Button
+    Friend WithEvents btnS31 As Button
+    Friend WithEvents btnS20 As Button
+    Friend WithEvents btnS21 As Button
+    Friend WithEvents btnS22 As Button
+    Friend WithEvents btnS23 As Button
+    Friend WithEvents btnS24 As Button
+    Friend WithEvents btnS25 As Button
+    Friend WithEvents btnS2 As Button
+    Friend WithEvents btnS3 As Button
+    Friend WithEvents btnS4 As Button
+    Friend WithEvents btnS5 As Button
+    Friend WithEvents btnS6 As Button
+    Friend WithEvents btnS7 As Button
+    Friend WithEvents btnS8 As Button
+    Friend WithEvents btnS9 As Button
+    Friend WithEvents btnS10 As Button
+    Friend WithEvents btnS11 As Button
+    Friend WithEvents btnS12 As Button
+    Friend WithEvents btnS13 As Button
+    Friend WithEvents btnS14 As Button
+    Friend WithEvents btnS15 As Button
+    Friend WithEvents btnS16 As Button
+    Friend WithEvents btnS17 As Button
+    Friend WithEvents btnS18 As Button
+    Friend WithEvents btnS19 As Button
+    Friend WithEvents btnN5 As Button
+    Friend WithEvents btnN1 As Button
+    Friend WithEvents btnN2 As Button
+    Friend WithEvents btnN3 As Button
+    Friend WithEvents btnN4 As Button
+    Friend WithEvents btnN6 As Button
+    Friend WithEvents btnN7 As Button
+    Friend WithEvents btnN8 As Button
+    Friend WithEvents btnN9 As Button
+    Friend WithEvents btnN0 As Button
+    Friend WithEvents btnS1 As Button
+    Friend WithEvents umToggle As Button
+    Private WithEvents ToolStripDropDownButton2 As ToolStripDropDownButton
+    Private WithEvents mItemUriMey As ToolStripMenuItem
 End Class
