@@ -6,7 +6,7 @@ Public NotInheritable Class mySplashScreen
     ''' <summary>
     ''' The path resolves against the program's folder, so a start from any working directory finds it.
     ''' </summary>
-    Private Sub SplashScreen1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub mySplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Splash screen background image must be set at runtime. Otherwise, Visual Studio
         ' will try to load it while we're trying to edit it, which in some cases results in a 

@@ -103,7 +103,7 @@ Partial Class taky
         Me.umToggle = New System.Windows.Forms.Button()
         Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.mItemUriMey = New System.Windows.Forms.ToolStripMenuItem()
-        Me.mitemMey = New System.Windows.Forms.ToolStripMenuItem()
+        Me.mItemMey = New System.Windows.Forms.ToolStripMenuItem()
         Me.statusStrip1.SuspendLayout()
         Me.grpBox1.SuspendLayout()
         Me.SuspendLayout()
@@ -1728,7 +1728,7 @@ Partial Class taky
         '
         Me.ToolStripDropDownButton2.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.ToolStripDropDownButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mItemUriMey, Me.mitemMey})
+        Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mItemUriMey, Me.mItemMey})
         Me.ToolStripDropDownButton2.Image = CType(resources.GetObject("ToolStripDropDownButton2.Image"), System.Drawing.Image)
         Me.ToolStripDropDownButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripDropDownButton2.Name = "ToolStripDropDownButton2"
@@ -1742,12 +1742,12 @@ Partial Class taky
         Me.mItemUriMey.Tag = "16"
         Me.mItemUriMey.Text = "க"
         '
-        'mitemMey
+        'mItemMey
         '
-        Me.mitemMey.Name = "mitemMey"
-        Me.mitemMey.Size = New System.Drawing.Size(180, 22)
-        Me.mitemMey.Tag = "க்"
-        Me.mitemMey.Text = "க்"
+        Me.mItemMey.Name = "mItemMey"
+        Me.mItemMey.Size = New System.Drawing.Size(180, 22)
+        Me.mItemMey.Tag = "க்"
+        Me.mItemMey.Text = "க்"
         '
         'taky
         '

@@ -1,7 +1,7 @@
 Partial Public Class taky
     Inherits System.Windows.Forms.Form
 
-    Private WithEvents mitemMey As ToolStripMenuItem
+    Private WithEvents mItemMey As ToolStripMenuItem
 
 
 
@@ -23,10 +23,10 @@ Partial Public Class taky
     ''' Restores each uu1 to uu12 label from field 1 of its comma-separated Tag, e.g. Tag "a,b"
     ''' gives "b". Every Tag needs at least two fields: a shorter one makes GetValue(1) throw
     ''' IndexOutOfRangeException, and a Tag of Nothing throws NullReferenceException. uu0's label is
-    ''' not touched. uSl is cleared as well.
+    ''' not touched. selectedMey is cleared as well.
     ''' </summary>
     Private Sub resetUri()
-        uSl = ""
+        selectedMey = ""
         str = CStr(uu1.Tag)
         um = str.Split(","c)
         uu1.Text = CStr(um.GetValue(1))

@@ -318,10 +318,10 @@ Partial Public Class taky
         umState = False
         If umState = True Then
             MeyToggle
-            mitemMey.Checked = True
+            mItemMey.Checked = True
             mItemUriMey.Checked = False
         Else
-            mitemMey.Checked = False
+            mItemMey.Checked = False
             mItemUriMey.Checked = True
         End If
 
@@ -380,7 +380,7 @@ Partial Public Class taky
     ''' <summary>
     ''' Save the position before the network call so it is kept even if the request fails.
     ''' </summary>
-    Private Sub frmCloseing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub taky_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
 
         'required to flush down settings on client server version, 
         My.Settings.Item("uxy") = Location

@@ -270,11 +270,11 @@ Partial Public Class taky
     End Sub
 
     ''' <summary>
-    ''' g6 is not handled here. It goes through taspClick, so it is sent and resets instead of
-    ''' relabelling the uu keys.
+    ''' g6 is not handled here. It goes through specialLetterClick, so it is sent and resets
+    ''' instead of relabelling the uu keys.
     ''' </summary>
     Private Sub meyClick(sender As Object, e As EventArgs) Handles mm18.Click, mm17.Click, mm16.Click, mm15.Click, mm14.Click, mm13.Click, mm12.Click, mm11.Click, mm10.Click, mm9.Click, mm8.Click, mm7.Click, mm6.Click, mm5.Click, mm4.Click, mm3.Click, mm2.Click, mm1.Click, g5.Click, g4.Click, g3.Click, g2.Click, g1.Click
-        uSl = sender.Text
+        selectedMey = sender.Text
         ' The caption goes through SendKeys, so any + ^ % ~ ( ) { } [ ] in it is read as a
         ' SendKeys code, not literal text.
         SendKeys.SendWait(sender.Text)
@@ -325,7 +325,7 @@ Partial Public Class taky
     ''' <summary>
     ''' These keys send their caption as typed text, then reset like the other non-consonant keys.
     ''' </summary>
-    Private Sub taspClick(sender As Object, e As EventArgs) Handles uu0.Click, s1.Click, g6.Click
+    Private Sub specialLetterClick(sender As Object, e As EventArgs) Handles uu0.Click, s1.Click, g6.Click
         SendKeys.SendWait(sender.Text)
         resetUri()
     End Sub

@@ -5,9 +5,9 @@ Partial Public Class taky
         str = sender.Tag.ToString()
         um = str.Split(",")
 
-        ' With uSl empty, the key's caption is sent as shown. Otherwise only the first part of its
-        ' comma-separated tag is sent.
-        If uSl <> "" Then
+        ' With selectedMey empty, the key's caption is sent as shown. Otherwise only the first part of
+        ' its comma-separated tag is sent.
+        If selectedMey <> "" Then
             If umState Then
                 ' The backspace removes the character sent just before, so that character is
                 ' replaced rather than followed. In SendKeys, "+" applies Shift to the next key.
@@ -68,7 +68,7 @@ Partial Public Class taky
         System.Diagnostics.Process.Start(e.LinkText)
     End Sub
 
-    Private Sub btnUriSwich_click(sender As Object, e As EventArgs) Handles mItemUriMey.Click, mitemMey.Click
+    Private Sub modeChgClick(sender As Object, e As EventArgs) Handles mItemUriMey.Click, mItemMey.Click
         ' Reset comes before the mode change, so a pending state from the old layout is not
         ' carried into the new one.
         resetUri()
@@ -84,14 +84,14 @@ Partial Public Class taky
 
             MeyToggle()
 
-            mitemMey.Checked = True
+            mItemMey.Checked = True
             mItemUriMey.Checked = False
 
         Else
 
             MeyToggleAlt()
 
-            mitemMey.Checked = False
+            mItemMey.Checked = False
             mItemUriMey.Checked = True
 
         End If

@@ -23,11 +23,11 @@ Partial Public Class taky
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' btn, uSl and str start as Nothing, not empty strings. Code that reads them before assigning
+    ''' btn, selectedMey and str start as Nothing, not empty strings. Code that reads them before assigning
     ''' them must handle Nothing.
     ''' </summary>
     Private btn As Button
-    Private uSl As String
+    Private selectedMey As String
     Private str As String
     ''' <summary>
     ''' In Visual Basic the 2 is the upper bound, not the length, so um holds three elements,

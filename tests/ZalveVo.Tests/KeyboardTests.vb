@@ -122,7 +122,7 @@ Public Class KeyboardTests
     <Fact>
     Public Sub ModeMenuAddsAndTakesAwayThePulli()
         Using f = Shown()
-            MenuItem(f, "mitemMey").PerformClick()
+            MenuItem(f, "mItemMey").PerformClick()
             Assert.Equal("க் ங் ச் ஞ் ட் ண் த் ந் ப் ம் ய் ர் ல் வ் ழ் ள் ற் ன்", Consonants(f))
             Assert.Equal("ஷ் ஸ் ஜ் ஹ் க்ஷ் ஸ்ரீ", Captions(f.g1, f.g2, f.g3, f.g4, f.g5, f.g6))
             Assert.Equal("அ/க்", f.umToggle.Text)
@@ -135,8 +135,8 @@ Public Class KeyboardTests
     <Fact>
     Public Sub ChoosingThePulliModeTwiceChangesNothing()
         Using f = Shown()
-            MenuItem(f, "mitemMey").PerformClick()
-            MenuItem(f, "mitemMey").PerformClick()
+            MenuItem(f, "mItemMey").PerformClick()
+            MenuItem(f, "mItemMey").PerformClick()
             MenuItem(f, "mItemUriMey").PerformClick()
             Assert.Equal(PlainConsonants, Consonants(f))
             f.mm1.PerformClick()
