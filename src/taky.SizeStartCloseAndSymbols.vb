@@ -23,18 +23,17 @@ Partial Public Class taky
 
         ' uu12.Tag holds comma-separated parts. Part 0 is only used to size the cell, and part 1
         ' is the text uu12 shows afterwards.
-        str = uu12.Tag.ToString
-        um = str.Split(",")
+        tagParts = uu12.Tag.ToString().Split(","c)
 
         ' Give uu12 its widest text and let it auto-size. Its measured size becomes the cell size
         ' for the top rows, so this must happen before any of those keys are sized.
-        uu12.Text = g5.Text & um.GetValue(0)
+        uu12.Text = g5.Text & tagParts(0)
         uu12.Font = New Font(uu12.Font.FontFamily, sender.Tag, FontStyle.Bold, GraphicsUnit.Point)
         uu12.AutoSize = True
         uu12.AutoSizeMode = AutoSizeMode.GrowAndShrink
         Dim tlRwW = uu12.Width
         Dim tlRwH = uu12.Height
-        uu12.Text = um.GetValue(1)
+        uu12.Text = tagParts(1)
         ' Turn auto-size off again, otherwise the explicit Width and Height set below would be
         ' overridden by the text size.
         uu12.AutoSize = False

@@ -2,8 +2,7 @@ Partial Public Class taky
     Inherits System.Windows.Forms.Form
 
     Private Sub uriClick(sender As Object, e As EventArgs) Handles uu1.Click, uu2.Click, uu3.Click, uu4.Click, uu5.Click, uu6.Click, uu7.Click, uu8.Click, uu9.Click, uu10.Click, uu11.Click, uu12.Click
-        str = sender.Tag.ToString()
-        um = str.Split(",")
+        tagParts = sender.Tag.ToString().Split(","c)
 
         ' With selectedMey empty, the key's caption is sent as shown. Otherwise only the first part of
         ' its comma-separated tag is sent.
@@ -11,9 +10,9 @@ Partial Public Class taky
             If umState Then
                 ' The backspace removes the character sent just before, so that character is
                 ' replaced rather than followed. In SendKeys, "+" applies Shift to the next key.
-                SendKeys.SendWait("{BACKSPACE}" & "+" & um.GetValue(0).ToString())
+                SendKeys.SendWait("{BACKSPACE}+" & tagParts(0))
             Else
-                SendKeys.SendWait(um.GetValue(0).ToString())
+                SendKeys.SendWait(tagParts(0))
             End If
 
         Else
@@ -104,84 +103,83 @@ Partial Public Class taky
         ' The first comma-separated part of uu1's tag is the mark appended to each consonant
         ' caption, and the second part is carried over. With "்,அ" from MeyToggleAlt, a caption
         ' "க" becomes "க்" and uu1's tag becomes ",அ".
-        str = uu1.Tag
-        um = str.Split(",")
+        tagParts = uu1.Tag.ToString().Split(","c)
 
         ' Blanking the first part means the mark is appended only once: while it is blank the mode
         ' is already on, and a second MeyToggle before MeyToggleAlt changes nothing.
-        If um.GetValue(0) = "" Then Exit Sub
-        uu1.Tag = "," + um.GetValue(1)
+        If tagParts(0) = "" Then Exit Sub
+        uu1.Tag = "," & tagParts(1)
 
         ' Each key's plain caption is parked in its Tag so MeyToggleAlt can put it back. Texts and
         ' Tags must move in this order.
         mm1.Tag = mm1.Text
-        mm1.Text = mm1.Text & um.GetValue(0)
+        mm1.Text = mm1.Text & tagParts(0)
 
         mm2.Tag = mm2.Text
-        mm2.Text = mm2.Text & um.GetValue(0)
+        mm2.Text = mm2.Text & tagParts(0)
 
         mm3.Tag = mm3.Text
-        mm3.Text = mm3.Text & um.GetValue(0)
+        mm3.Text = mm3.Text & tagParts(0)
 
         mm4.Tag = mm4.Text
-        mm4.Text = mm4.Text & um.GetValue(0)
+        mm4.Text = mm4.Text & tagParts(0)
 
         mm5.Tag = mm5.Text
-        mm5.Text = mm5.Text & um.GetValue(0)
+        mm5.Text = mm5.Text & tagParts(0)
 
         mm6.Tag = mm6.Text
-        mm6.Text = mm6.Text & um.GetValue(0)
+        mm6.Text = mm6.Text & tagParts(0)
 
         mm7.Tag = mm7.Text
-        mm7.Text = mm7.Text & um.GetValue(0)
+        mm7.Text = mm7.Text & tagParts(0)
 
         mm8.Tag = mm8.Text
-        mm8.Text = mm8.Text & um.GetValue(0)
+        mm8.Text = mm8.Text & tagParts(0)
 
         mm9.Tag = mm9.Text
-        mm9.Text = mm9.Text & um.GetValue(0)
+        mm9.Text = mm9.Text & tagParts(0)
 
         mm10.Tag = mm10.Text
-        mm10.Text = mm10.Text & um.GetValue(0)
+        mm10.Text = mm10.Text & tagParts(0)
 
         mm11.Tag = mm11.Text
-        mm11.Text = mm11.Text & um.GetValue(0)
+        mm11.Text = mm11.Text & tagParts(0)
 
         mm12.Tag = mm12.Text
-        mm12.Text = mm12.Text & um.GetValue(0)
+        mm12.Text = mm12.Text & tagParts(0)
 
         mm13.Tag = mm13.Text
-        mm13.Text = mm13.Text & um.GetValue(0)
+        mm13.Text = mm13.Text & tagParts(0)
 
         mm14.Tag = mm14.Text
-        mm14.Text = mm14.Text & um.GetValue(0)
+        mm14.Text = mm14.Text & tagParts(0)
 
         mm15.Tag = mm15.Text
-        mm15.Text = mm15.Text & um.GetValue(0)
+        mm15.Text = mm15.Text & tagParts(0)
 
         mm16.Tag = mm16.Text
-        mm16.Text = mm16.Text & um.GetValue(0)
+        mm16.Text = mm16.Text & tagParts(0)
 
         mm17.Tag = mm17.Text
-        mm17.Text = mm17.Text & um.GetValue(0)
+        mm17.Text = mm17.Text & tagParts(0)
 
         mm18.Tag = mm18.Text
-        mm18.Text = mm18.Text & um.GetValue(0)
+        mm18.Text = mm18.Text & tagParts(0)
 
         g1.Tag = g1.Text
-        g1.Text = g1.Text & um.GetValue(0)
+        g1.Text = g1.Text & tagParts(0)
 
         g2.Tag = g2.Text
-        g2.Text = g2.Text & um.GetValue(0)
+        g2.Text = g2.Text & tagParts(0)
 
         g3.Tag = g3.Text
-        g3.Text = g3.Text & um.GetValue(0)
+        g3.Text = g3.Text & tagParts(0)
 
         g4.Tag = g4.Text
-        g4.Text = g4.Text & um.GetValue(0)
+        g4.Text = g4.Text & tagParts(0)
 
         g5.Tag = g5.Text
-        g5.Text = g5.Text & um.GetValue(0)
+        g5.Text = g5.Text & tagParts(0)
     End Sub
 
     Private Sub MeyToggleAlt()

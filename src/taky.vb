@@ -23,17 +23,14 @@ Partial Public Class taky
     Private components As System.ComponentModel.IContainer
 
     ''' <summary>
-    ''' btn, selectedMey and str start as Nothing, not empty strings. Code that reads them before assigning
-    ''' them must handle Nothing.
+    ''' selectedMey starts as Nothing, not an empty string. Code that reads it before assigning it
+    ''' must handle Nothing.
     ''' </summary>
-    Private btn As Button
     Private selectedMey As String
-    Private str As String
     ''' <summary>
-    ''' In Visual Basic the 2 is the upper bound, not the length, so um holds three elements,
-    ''' indexed 0 to 2. Each starts as Nothing until code assigns it.
+    ''' The comma-separated parts of the Tag that a key handler split last.
     ''' </summary>
-    Private um(2) As String
+    Private tagParts As String()
     ''' <summary>
     ''' umState is True from construction, before any handler runs.
     ''' </summary>
