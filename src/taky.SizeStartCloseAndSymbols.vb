@@ -330,11 +330,10 @@ Partial Public Class taky
         'handle screen display settings menu
         Dim pt As Point = My.Settings.Item("uxy")
         ' A saved X of 0 is treated as no saved position, so the designer location is kept.
-        If pt.X = 0 Then
-        Else
+        If pt.X <> 0 Then
             ' Manual, so that the saved position is not centred again after Load (as Mono does).
             StartPosition = FormStartPosition.Manual
-            Location = My.Settings.Item("uxy")
+            Location = pt
         End If
 
         ' 1 selects the horizontal layout, 2 the square one, and any other value the vertical one.
@@ -388,7 +387,7 @@ Partial Public Class taky
         ' Create a httpClient object
         Dim client As HttpClient = New HttpClient()
         ' The query string carries the running version.
-        Dim request = New HttpRequestMessage(HttpMethod.[Get], My.Settings.versionurl & "?c=" & My.Application.Info.Version.ToString)
+        Dim request = New HttpRequestMessage(HttpMethod.Get, My.Settings.versionurl & "?c=" & My.Application.Info.Version.ToString)
         ' This blocks until the reply arrives, so closing waits on the network.
         Dim response As HttpResponseMessage
         Try
@@ -404,7 +403,7 @@ Partial Public Class taky
         ' Only a 200 reply whose body parses as a version is stored. The body is saved verbatim and
         ' parsed as a version at the next startup.
         If (response.StatusCode = Net.HttpStatusCode.OK) Then
-            Dim body As String = response.Content.ReadAsStringAsync().Result.ToString
+            Dim body As String = response.Content.ReadAsStringAsync().Result
             If Version.TryParse(body, Nothing) Then
                 My.Settings.Item("version") = body
                 My.Settings.Save()

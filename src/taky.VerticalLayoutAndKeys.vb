@@ -258,10 +258,10 @@ Partial Public Class taky
     ''' <summary>
     ''' Tag is sent rather than Text, so the caption can read freely while Tag holds the SendKeys
     ''' string, such as "{ENTER}". SendWait returns only after the keys are processed, so resetUri
-    ''' runs after delivery. The late-bound sender.Tag() call needs Option Strict Off.
+    ''' runs after delivery. The late-bound sender.Tag needs Option Strict Off.
     ''' </summary>
     Private Sub spKeysClick(sender As Object, e As EventArgs) Handles btnSpace.Click, btnEnter.Click, btnBackspace.Click
-        SendKeys.SendWait(sender.Tag())
+        SendKeys.SendWait(sender.Tag)
         resetUri()
     End Sub
 

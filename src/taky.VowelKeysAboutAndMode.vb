@@ -25,7 +25,7 @@ Partial Public Class taky
     Private Sub brandbtn_Click(sender As Object, e As EventArgs) Handles brandbtn.Click
         mySplashScreen.ControlBox = True
         mySplashScreen.FormBorderStyle = FormBorderStyle.FixedToolWindow
-        mySplashScreen.BackColor = Color.FromName("White")
+        mySplashScreen.BackColor = Color.White
         mySplashScreen.TransparencyKey = Color.Empty
         mySplashScreen.Text = "உரிமம்"
         mySplashScreen.Show()
@@ -45,7 +45,7 @@ Partial Public Class taky
             .ReadOnly = True
             .BackColor = Color.White
             .BorderStyle = BorderStyle.None
-            .Font = New Font(uu0.Font.FontFamily, "9", FontStyle.Regular, GraphicsUnit.Point)
+            .Font = New Font(uu0.Font.FontFamily, 9, FontStyle.Regular, GraphicsUnit.Point)
             ' Selecting all text lets SelectionIndent apply to every paragraph. The saved
             ' selection is then restored.
             .SelectionStart = 0
